@@ -2,20 +2,20 @@ Imports System.Globalization
 
 Public Class doform
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkPaypal.LinkClicked
+    Private Sub lnkPaypal_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkPaypal.LinkClicked
         ' This URL is separate from lnkPaypal.Text, so both must change together.
         Process.Start("https://www.paypal.me/exampledonee")
         lnkPaypal.LinkVisited = True
         ' A black visited color marks a detail the user already clicked.
         lnkPaypal.VisitedLinkColor = Color.Black
     End Sub
-    Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkKakaoID.LinkClicked
+    Private Sub lnkKakaoID_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkKakaoID.LinkClicked
         Clipboard.SetText(lnkKakaoID.Text)
         lnkKakaoID.LinkVisited = True
         lnkKakaoID.VisitedLinkColor = Color.Black
     End Sub
 
-    Private Sub LinkLabel3_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkWooriBank.LinkClicked
+    Private Sub lnkWooriBank_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkWooriBank.LinkClicked
         ' Hyphens are stripped so only digits reach the clipboard, e.g. "1000-000-000000" becomes
         ' "1000000000000".
         Clipboard.SetText(Replace(lnkWooriBank.Text, "-", ""))
@@ -23,7 +23,7 @@ Public Class doform
         lnkWooriBank.VisitedLinkColor = Color.Black
     End Sub
 
-    Private Sub LinkLabel4_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkKakaoBank.LinkClicked
+    Private Sub lnkKakaoBank_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkKakaoBank.LinkClicked
         Clipboard.SetText(Replace(lnkKakaoBank.Text, "-", ""))
         lnkKakaoBank.LinkVisited = True
         lnkKakaoBank.VisitedLinkColor = Color.Black
